@@ -1,2 +1,5 @@
 Public Class Form1
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        entrada.Close()
+    End Sub
 End Class

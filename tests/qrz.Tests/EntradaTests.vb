@@ -25,4 +25,15 @@ Public Class EntradaTests
         main.Close()
         splash.Close()
     End Sub
+
+    <Fact>
+    Public Sub ClosingForm1ClosesEntrada()
+        Dim splash = qrz.My.Forms.entrada
+        Dim splashClosed = False
+        AddHandler splash.FormClosed, Sub() splashClosed = True
+        splash.Show()
+        PumpUntil(Function() qrz.My.Forms.Form1.Visible)
+        qrz.My.Forms.Form1.Close()
+        Assert.True(splashClosed)
+    End Sub
 End Class
